@@ -46,7 +46,7 @@ Module ModMain
 		End With
 		TempPath = Environ("Temp") + "\dalrotia2"
 
-		formVWbrick = New frmVWbrick
+		formVWbrick = frmVWbrick
 		System.Windows.Forms.Application.Run(formVWbrick)
 	End Sub
 End Module
