@@ -38,8 +38,16 @@ Friend Class Program
     End Sub
 
     Public Shared Function OpenForm(Of T As Form)() As T
-        Return WaitFor(Function() Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible))
+        Dim form As T = WaitFor(Function() Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible))
+        Settle(form)
+        Return form
     End Function
+
+    ''' <summary>Waits until the program has done what it was doing, such as a form's Load.</summary>
+    Public Shared Sub Settle(ByVal control As Control)
+        control.Invoke(New Action(Sub()
+                                  End Sub))
+    End Sub
 
     Public Shared Function WaitFor(Of T)(ByVal found As Func(Of T)) As T
         Dim until As Date = Now.AddSeconds(10)
@@ -62,7 +70,9 @@ Friend Class Program
         Dim message As String = CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))
         Dim pressed As Button = box.Controls.OfType(Of Button)().First(Function(b) b.Text = button)
         box.Invoke(New Action(AddressOf pressed.PerformClick))
-        WaitFor(Function() Not box.Visible)
+        ' Closing the program from within the box's own message loop would leave Application.Run
+        ' waiting, so this waits until that loop has ended.
+        WaitFor(Function() Not box.Modal)
         Return message
     End Function
 
@@ -70,6 +80,7 @@ Friend Class Program
     Public Sub Load()
         Click(Main.cmdGo)
         WaitFor(Function() Main.cmdSendCFG.Enabled)
+        Settle(Main)
     End Sub
 
     Public Sub TypeInto(ByVal box As Control, ByVal text As String)
@@ -87,7 +98,7 @@ Friend Class Program
                                        form.Close()
                                    Next
                                End Sub))
-        ui.Join()
+        If Not ui.Join(10000) Then Throw New TimeoutException("The program did not end.")
         Unplug()
     End Sub
 End Class
