@@ -9,6 +9,11 @@ Public Class SweepTests
         Program.WaitFor(Function() dialog.txtHz_min.Text = start)
     End Sub
 
+    Private Shared Sub Apply(ByVal dialog As frmSetSweep)
+        Program.Click(dialog.cmdApply)
+        Program.WaitFor(Function() Not dialog.Visible)
+    End Sub
+
     <Fact>
     Public Sub PresetAppliedToEachChannelIsShownAndSent()
         Using program As New Program()
@@ -17,15 +22,13 @@ Public Class SweepTests
             Dim dialog As frmSetSweep = OpenSweep(main.cmdMore(0))
             Assert.Equal({"800", "2000"}, {dialog.txtHz_min.Text, dialog.txtHz_max.Text})
             Pick(dialog, dialog._optSweep_3, "2300")
-            Program.Click(dialog.cmdApply)
-            Program.WaitFor(Function() Not dialog.Visible)
+            Apply(dialog)
             Assert.Equal({"2300", "6000"}, {main.txtHz_min(0).Text, main.txtHz_max(0).Text})
 
             dialog = OpenSweep(main.txtHz_min(1))
             Assert.Equal({"1700", "3500"}, {dialog.txtHz_min.Text, dialog.txtHz_max.Text})
             Pick(dialog, dialog._optSweep_0, "450")
-            Program.Click(dialog.cmdApply)
-            Program.WaitFor(Function() Not dialog.Visible)
+            Apply(dialog)
             Assert.Equal({"450", "1125"}, {main.txtHz_min(1).Text, main.txtHz_max(1).Text})
             Assert.Equal({"2300", "6000"}, {main.txtHz_min(0).Text, main.txtHz_max(0).Text})
 
@@ -57,8 +60,7 @@ Public Class SweepTests
             Assert.Equal({"800", "2000"}, {main.txtHz_min(0).Text, main.txtHz_max(0).Text})
             program.TypeInto(dialog.txtHz_min, "900")
             program.TypeInto(dialog.txtHz_max, "1125")
-            Program.Click(dialog.cmdApply)
-            Program.WaitFor(Function() Not dialog.Visible)
+            Apply(dialog)
             Assert.Equal({"900", "1125"}, {main.txtHz_min(0).Text, main.txtHz_max(0).Text})
         End Using
     End Sub
