@@ -158,8 +158,8 @@ Friend Class frmVWbrick
 			' only after a load has filled it.
 			attr = GetAttr(f)
 			
-			' Any nonzero attribute counts as hidden, and the file is set back to Hidden after
-			' writing.
+			' Any nonzero attribute is cleared for writing, and the file gets its attributes back
+			' afterwards.
 			If attr <> 0 Then
 				hidd = True
 				'File is hidden
@@ -174,12 +174,14 @@ Friend Class frmVWbrick
 			Print(1, strtime)
 			FileClose(1)
 			If hidd = True Then
-				SetAttr(f, FileAttribute.Hidden)
+				SetAttr(f, attr)
 			End If
 			
-			Call xFileCopy(TempPath, VWbrickDrive(), "time.txt")
-			
-			MsgBox("The datalogger clock has been updated.")
+			If VWbrickDrive() = "" Then
+				MsgBox("Datalogger not connected")
+			ElseIf xFileCopy(TempPath, VWbrickDrive(), "time.txt") Then
+				MsgBox("The datalogger clock has been updated.")
+			End If
 		End If
 	End Sub
 	
@@ -212,6 +214,7 @@ Friend Class frmVWbrick
 	End Sub
 	
 	Public Sub GetCFG()
+		On Error GoTo errhandler
 		Dim strLine As String
 		Dim CHnum As Short
 
@@ -223,8 +226,8 @@ Friend Class frmVWbrick
 		
 		' Dir returns only the first match for each pattern. The config is used only when its name
 		' is exactly 8 characters and its first four match the log file's, e.g. "ABCD.cfg" with
-		' "ABCD0001.log".
-		If CFGname <> "" And Len(CFGname) = 8 And VB.Left(LOGname, 4) = VB.Left(CFGname, 4) Then
+		' "ABCD0001.log", or when there is no log file yet.
+		If CFGname <> "" And Len(CFGname) = 8 And (LOGname = "" Or VB.Left(LOGname, 4) = VB.Left(CFGname, 4)) Then
 			
 			FileOpen(1, TempPath & "\" & CFGname, OpenMode.Input)
 			
@@ -236,8 +239,7 @@ Friend Class frmVWbrick
 				' until a [ChannelN] header is seen, so channel keys above it land in index 0.
 				Select Case LCase(PropertyName(strLine))
 					Case "reading_interval"
-						' CShort throws on an empty or non-numeric value, and there is no handler
-						' here, so file 1 is left open.
+						' CShort throws on an empty or non-numeric value; errhandler closes file 1.
 						VWbrick.Reading_Interval = CShort(PropertyValue(strLine))
 					Case "timer_start"
 						VWbrick.Timer_Start = PropertyValue(strLine)
@@ -267,10 +269,14 @@ Friend Class frmVWbrick
 			FileClose(1)
 		Else
 			MsgBox(VB.Left(LOGname, 4) & ".cfg does not exist. It will be generated with default values on the datalogger.")
-			' With no .log file, LOGname is "" and CFGname becomes just ".cfg".
+			' With no .log file and no .cfg file, LOGname is "" and CFGname becomes just ".cfg".
 			CFGname = VB.Left(LOGname, 4) & ".cfg"
 		End If
 		
+		Exit Sub
+errhandler:
+		FileClose(1)
+		MsgBox("Error in reading " & CFGname & vbNewLine & Err.Description, MsgBoxStyle.Critical)
 	End Sub
 	
 	Public Sub SaveCFG()
@@ -316,9 +322,11 @@ Friend Class frmVWbrick
 			FileClose(1)
 
 			' This copies every .cfg in the temp folder, not only CFGname.
-			Call xFileCopy(TempPath, VWbrickDrive(), "*.cfg")
-			
-			MsgBox(CFGname & " has been updated.", MsgBoxStyle.OkOnly, "DalroTia2")
+			If VWbrickDrive() = "" Then
+				MsgBox("Datalogger not connected")
+			ElseIf xFileCopy(TempPath, VWbrickDrive(), "*.cfg") Then
+				MsgBox(CFGname & " has been updated.", MsgBoxStyle.OkOnly, "DalroTia2")
+			End If
 		End If
 	End Sub
 	

@@ -42,6 +42,45 @@ Public Class LoggerTests
     End Sub
 
     <Fact>
+    Public Sub LoadOfAConfigurationWithANonNumberReportsItAndLoadsAgainOnceMended()
+        Using program As New Program(prepare:=Sub(drive) IO.File.WriteAllText(IO.Path.Combine(drive, "ABCD.cfg"), "Reading_Interval=600" & vbCrLf & "Num_Retry=" & vbCrLf))
+            Program.Click(program.Main.cmdGo)
+            Assert.StartsWith("Error in reading ABCD.cfg", Program.Answer("OK"))
+            Program.WaitFor(Function() program.Main.cmdSendCFG.Enabled)
+            IO.File.WriteAllText(IO.Path.Combine(program.Drive, "ABCD.cfg"), "Num_Retry=4" & vbCrLf)
+            program.Load()
+            Assert.Equal("4", program.Main.txtNum_Retry.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LoadAndSendWithNoLogFileYetUseTheLoggersConfiguration()
+        Using program As New Program(prepare:=Sub(drive) IO.File.Delete(IO.Path.Combine(drive, "ABCD0001.log")))
+            program.Load()
+            Assert.Equal("600", program.Main.txtReading_Interval.Text)
+            Program.Click(program.Main.cmdSendCFG)
+            Assert.Equal("Do you want to send the new configuration to datalogger?", Program.Answer("Yes"))
+            Assert.Equal("ABCD.cfg has been updated.", Program.Answer("OK"))
+            Assert.Equal({"ABCD.cfg"}, IO.Directory.GetFiles(program.Drive, "*.cfg").Select(AddressOf IO.Path.GetFileName))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SyncAndSendAfterTheLoggerIsUnpluggedSayItIsNotConnected()
+        Using program As New Program()
+            program.Load()
+            Program.Click(program.Main.cmdSendCFG)
+            Program.MessageBox()
+            Program.Unplug()
+            Assert.Equal("Do you want to send the new configuration to datalogger?", Program.Answer("Yes"))
+            Assert.Equal("Datalogger not connected", Program.Answer("OK"))
+            Program.Click(program.Main.cmdSyncTime)
+            Assert.Equal("Do you want to synchronize logger clock to PC time?", Program.Answer("Yes"))
+            Assert.Equal("Datalogger not connected", Program.Answer("OK"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub SyncWritesThePCTimeToTheLogger()
         Using program As New Program()
             program.Load()

@@ -64,9 +64,14 @@ Friend Class Program
         control.BeginInvoke(New Action(Sub() GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {EventArgs.Empty})))
     End Sub
 
+    ''' <summary>Waits for a message box to be shown.</summary>
+    Public Shared Function MessageBox() As Form
+        Return WaitFor(Function() Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Visible AndAlso f.GetType().Name = "MessageBoxForm"))
+    End Function
+
     ''' <summary>Waits for the message box, presses its button and returns its message.</summary>
     Public Shared Function Answer(ByVal button As String) As String
-        Dim box As Form = WaitFor(Function() Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Visible AndAlso f.GetType().Name = "MessageBoxForm"))
+        Dim box As Form = MessageBox()
         Dim message As String = CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))
         Dim pressed As Button = box.Controls.OfType(Of Button)().First(Function(b) b.Text = button)
         box.Invoke(New Action(AddressOf pressed.PerformClick))
@@ -87,7 +92,7 @@ Friend Class Program
         box.Invoke(New Action(Sub() box.Text = text))
     End Sub
 
-    Private Shared Sub Unplug()
+    Public Shared Sub Unplug()
         Process.Start("rm", "-f " & DriveLink).WaitForExit()
     End Sub
 
