@@ -188,7 +188,7 @@ Friend Class frmVWbrick
 	
 	Private Sub frmVWbrick_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 		Me.Text = My.Application.Info.Title & " (Version " & My.Application.Info.Version.Major & "." & My.Application.Info.Version.Minor & "." & My.Application.Info.Version.Revision & ")"
-        Me.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+        Me.BackColor = System.Drawing.SystemColors.Control
         Dim D1 As Boolean
         Dim D2 As Boolean
         D1 = (VB6.PixelsToTwipsX(Me.Width) = 7770) And (VB6.PixelsToTwipsY(Me.Height) = 7230)

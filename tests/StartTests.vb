@@ -4,6 +4,7 @@ Public Class StartTests
         Using program As New Program(plugIn:=False)
             Dim main As frmVWbrick = program.Main
             Dim version As Version = GetType(frmVWbrick).Assembly.GetName().Version
+            Assert.Equal(Drawing.SystemColors.Control, main.BackColor)
             Assert.Equal("MelriTra (Version " & version.Major & "." & version.Minor & "." & version.Revision & ")", main.Text)
             Program.WaitFor(Function() main.txtPCtime.Text <> "")
             Dim first As String = main.txtPCtime.Text
