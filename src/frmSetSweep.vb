@@ -1,6 +1,5 @@
 Option Strict Off
 Option Explicit On
-Imports Microsoft.VisualBasic.Compatibility
 ''' <summary>
 ''' Dialog for one channel's sweep range. The caller sets vIndex, vHz_min and vHz_max before showing
 ''' it, and only Apply writes back to frmVWbrick.
@@ -41,10 +40,6 @@ Friend Class frmSetSweep
 	End Sub
 	
 	Private Sub cmdCancel_MouseDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles cmdCancel.MouseDown
-		Dim Button As Short = eventArgs.Button \ &H100000
-		Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
-		Dim X As Single = VB6.PixelsToTwipsX(eventArgs.X)
-		Dim Y As Single = VB6.PixelsToTwipsY(eventArgs.Y)
 		Me.Close()
 	End Sub
 	
@@ -87,10 +82,6 @@ Friend Class frmSetSweep
 	End Function
 	
 	Private Sub optSweep_MouseDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles optSweep.MouseDown
-		Dim Button As Short = eventArgs.Button \ &H100000
-		Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
-		Dim X As Single = VB6.PixelsToTwipsX(eventArgs.X)
-		Dim Y As Single = VB6.PixelsToTwipsY(eventArgs.Y)
 		' Clicking a button that is already checked raises no CheckedChanged, so this reloads the
 		' preset after a manual edit.
 		Select Case optSweep.GetIndex(eventSender)

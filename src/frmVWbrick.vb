@@ -13,15 +13,12 @@ Friend Class frmVWbrick
 	End Function
 	Public Function DriveExists(ByVal sDrive As String) As Boolean
 		Dim sDrives As String
-		Dim L As Object
 
 		sDrives = VB.Space(64)
 
 		If VB.Len(sDrive) = 0 Then Exit Function
 		NativeMethods.GetLogicalDriveStrings(VB.Len(sDrives), sDrives)
 
-		For L = 1 To VB.Len(sDrives) Step 4
-		Next L
 		' InStr gives a position; any nonzero position converts to True. Only the first letter of
 		' sDrive is compared.
 		DriveExists = InStr(1, sDrives, VB.Left(sDrive, 1), CompareMethod.Text)
@@ -132,7 +129,6 @@ Friend Class frmVWbrick
 	End Sub
 
 	Private Sub cmdMoreAdv_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdMoreAdv.Click
-		Dim Index As Short = cmdMoreAdv.GetIndex(eventSender)
 		frmMoreAdv.Show()
 	End Sub
 	
@@ -149,7 +145,6 @@ Friend Class frmVWbrick
 			Dim strtime As String
 			Dim f As String
 			Dim attr As FileAttribute
-			Dim attr1 As FileAttribute
 			Dim hidd As Boolean
 			
 			f = TempPath & "\time.txt"
@@ -163,8 +158,7 @@ Friend Class frmVWbrick
 			If attr <> 0 Then
 				hidd = True
 				'File is hidden
-				attr1 = FileAttribute.Normal
-				SetAttr(f, attr1)
+				SetAttr(f, FileAttribute.Normal)
 			Else
 				hidd = False
 			End If

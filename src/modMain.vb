@@ -16,7 +16,6 @@ Module ModMain
 	Public TempPath As String
 	Public VWbrick As myVWbrick
 	Sub Main()
-		Dim formVWbrick As frmVWbrick
 		With VWbrick
 			.Reading_Interval = 3600
 			.Timer_Start = "00:00"
@@ -46,7 +45,6 @@ Module ModMain
 		End With
 		TempPath = Environ("Temp") + "\dalrotia2"
 
-		formVWbrick = frmVWbrick
-		System.Windows.Forms.Application.Run(formVWbrick)
+		System.Windows.Forms.Application.Run(frmVWbrick)
 	End Sub
 End Module
