@@ -145,7 +145,7 @@ Friend Class frmVWbrick
 			Dim strtime As String
 			Dim f As String
 			Dim attr As FileAttribute
-			Dim hidd As Boolean
+			Dim attrCleared As Boolean
 			
 			f = TempPath & "\time.txt"
 			
@@ -156,18 +156,17 @@ Friend Class frmVWbrick
 			' Any nonzero attribute is cleared for writing, and the file gets its attributes back
 			' afterwards.
 			If attr <> 0 Then
-				hidd = True
-				'File is hidden
+				attrCleared = True
 				SetAttr(f, FileAttribute.Normal)
 			Else
-				hidd = False
+				attrCleared = False
 			End If
 			
 			FileOpen(1, f, OpenMode.Output)
 			strtime = VB6.Format(Now, "yyyy-mm-dd hh:nn:ss")
 			Print(1, strtime)
 			FileClose(1)
-			If hidd = True Then
+			If attrCleared = True Then
 				SetAttr(f, attr)
 			End If
 			
